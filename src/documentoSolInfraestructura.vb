@@ -1,0 +1,110 @@
+Imports Infragistics.Win.UltraWinGrid
+Imports MdlGeneralesEX
+Imports MdlGeneralesEX.mdlGenerales
+Imports MdlGeneralesEX.WSNITV2ControlEJB
+Imports MdlGeneralesEX.WSBUQUEV2ControlEJB
+Imports MdlGeneralesEX.WSCiudadV2ControlEJB
+
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class documentoSolInfraestructura
+    Inherits MdlGeneralesEX.DefaultForm
+    Implements MFB
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents UltraLabel57 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel56 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel55 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel54 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel53 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel63 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblct As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblpv As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel67 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblpf As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel69 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel68 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblpuertofijo As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblembarque As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblmuellaje As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblatraqesp As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblatraqnoesp As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblcuotadiaria As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblpuertovariable As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel74 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel73 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel72 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel71 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraGrid1 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents lblPersonalidad As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel8 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraTabPageControl6 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraFormattedTextEditor1 As Infragistics.Win.FormattedLinkLabel.UltraFormattedTextEditor
+    Friend WithEvents lblmon3 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblmon2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblmon1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents DS_Auxiliar As DS_Auxiliar
+    Friend WithEvents SOLINFRAESTRUCTURACARGABindingSource As System.Windows.Forms.BindingSource
+    ''' <summary>
+    ''' Despite its name, this field is typed as the SOL_INFRAESTRUCTURA_CARGA data table of
+    ''' DS_Auxiliar, not as a table adapter.
+    ''' </summary>
+    Friend WithEvents SOL_INFRAESTRUCTURA_CARGATableAdapter As DS_Auxiliar.SOL_INFRAESTRUCTURA_CARGADataTable
+    Friend WithEvents UltraDataSource1 As Infragistics.Win.UltraWinDataSource.UltraDataSource
+    ''' <summary>
+    ''' Unlike the other lbl fields, which are UltraLabel controls, these two are UltraTextEditor
+    ''' controls. Code that reads or sets them works with an editor rather than a label.
+    ''' </summary>
+    Friend WithEvents lblcargaexpo As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblcargaimpo As Infragistics.Win.UltraWinEditors.UltraTextEditor
+
+    ''' <summary>
+    ''' objParent starts as a plain new Object rather than Nothing, so reading it before it is
+    ''' assigned does not throw a null reference.
+    ''' </summary>
+    Dim objParent As Object = New Object()
+    ''' <summary>
+    ''' Until it is assigned, this field holds the zero value of enumRolesUsuario.
+    ''' </summary>
+    Dim ppTipoRolDocumento As mdlGenerales.enumRolesUsuario
+    ''' <summary>
+    ''' Both fields start at 0 and keep that value until they are assigned.
+    ''' </summary>
+    Dim pViaje As Integer = 0
+    Dim pViaje2 As Integer = 0
+    ''' <summary>
+    ''' In Visual Basic, resp(1) sets the upper bound to 1, so the array has two slots, indexes 0
+    ''' and 1, and both hold Nothing until they are assigned.
+    ''' </summary>
+    Dim resp(1) As MdlGeneralesEX.WSEDIV2ControlEJB.ClsSolInfraRespuesta
+
+    ''' <summary>
+    ''' InitializeComponent must run first in the constructor. Every control field is Nothing until
+    ''' it runs, so anything that touches a control has to come after this call.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' DebuggerNonUserCode makes the debugger step over this method when Just My Code is enabled.
+    ''' </summary>
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            ' components stays Nothing when the designer adds no container-owned component, and
+            ' this check guards against that. When disposing is False, the call comes from the
+            ' finalizer, so managed objects are left alone.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' The Finally block makes sure the base form still releases its window handle and
+            ' child controls even if disposing the components container throws.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+End Class
