@@ -74,8 +74,9 @@ Partial Public Class documentoSolInfraestructura
                 Me.habilitaBotonesPorEstado(gEstadoDocumentoActual, CDec(Me.pTipoRolDocumento), gTipoDocumento, gobjEJBDocumento)
             End If
 
-            ' The initial action runs only after the document is loaded and the buttons are set.
-            ' That way it sees the same state the user would see.
+            ' The initial action runs only after the document and its data are loaded and the
+            ' buttons are set. That way it sees the same state the user would see.
+            llena_datos(pViaje, pObjDocumento)
             Select Case penumAccionInicialDeDocumento
                 Case enumAccionesDeDocumento.AprobarDocumento
                     Aprobar() 'Esta firmando el documento
@@ -98,9 +99,8 @@ Partial Public Class documentoSolInfraestructura
                 Case enumAccionesDeDocumento.validarFirma
                     '/NINGUN EVENTO
             End Select
-            ' The voyage data is loaded after the initial action. For a document that is still in
-            ' state 100, Nuevo then resets the header fields on top of it.
-            llena_datos(pViaje, pObjDocumento)
+            ' For a document that is still in state 100, Nuevo then resets the header fields on
+            ' top of the loaded data.
             If gEstadoDocumentoActual = CType(100, enumEstadoDeDocumento) Then
                 Nuevo()
             End If

@@ -133,6 +133,11 @@ Namespace UltraWinGrid
 
         Public ReadOnly Property DisplayLayout As New UltraGridLayout
 
+        Public Sub New()
+            AllowUserToAddRows = False
+            [ReadOnly] = True
+        End Sub
+
         ''' <summary>The row the user is on; Nothing while no row is active.</summary>
         Public ReadOnly Property ActiveRow As DataGridViewRow
             Get
