@@ -195,8 +195,9 @@ Partial Public Class documentoSolInfraestructura
                 End If
 
                 ' eta and etf must have at least 10 characters, or Substring throws and the catch
-                ' below shows the printing message. Each call appends a new row to the form-level
-                ' table, which is not cleared here.
+                ' below shows the printing message. The form-level table is cleared first, so a
+                ' second print shows the document once.
+                Me.DS_Auxiliar.SOL_INFRAESTRUCTURA.Clear()
                 Me.DS_Auxiliar.SOL_INFRAESTRUCTURA.AddSOL_INFRAESTRUCTURARow(0, resp(0).nidsolinfra, resp(0).vid, resp(0).pdia, resp(0).pmes, resp(0).panio, resp(0).nomnaviera, resp(0).domicilionaviera, resp(0).responsablenaviera, resp(0).representante, resp(0).personalidad, resp(0).buque, resp(0).bandera, resp(0).eslora, resp(0).trb, resp(0).impo, resp(0).expo, resp(0).impocarga, resp(0).expocarga, resp(0).tonimpo, resp(0).tonexpo, resp(0).unidimpo, resp(0).unidexpo, resp(0).eta.Substring(0, 10), resp(0).heta, resp(0).pasajeros, resp(0).muelle, resp(0).productividad, resp(0).estadia, resp(0).etf.Substring(0, 10), resp(0).hetf, resp(0).turistico, resp(0).puertofijo, resp(0).puertovariable, resp(0).cuotadiaria, resp(0).atraqnoesp, resp(0).atraqesp, resp(0).muellaje, resp(0).embarque, resp(0).moneda, firmaReportes(), 0)
 
                 ' AcceptChanges marks the rows as unchanged before the dataset is bound to the

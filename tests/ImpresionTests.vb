@@ -9,7 +9,7 @@ Public Class ImpresionTests
     Public Sub ImpresionInicialMuestraLaSolicitudAprobadaConSuFirma()
         Crear("jperez", "1001")
         Pulsar(Abrir("jperez", "documento", "1").BarraSuperior1.tlbarBtnAprobar)
-        Abrir("jperez", "documento", "1", "ImpresionDocumento")
+        Dim documento As documentoSolInfraestructura = Abrir("jperez", "documento", "1", "ImpresionDocumento")
         Assert.Equal(0, mensajes)
         Dim informe As String = Ventana(Of FormaDeImpresion)().CrystalReportViewer1.Text
         Assert.Contains("BUQUE: Estrella del Mar", informe)
@@ -17,6 +17,10 @@ Public Class ImpresionTests
         Assert.Contains("ETA: 2026-12-20", informe)
         Assert.Contains("IMPOCARGA: Contenedores de 40 pies con carga general", informe)
         Assert.Contains("LEGALES: Firmado digitalmente por Juan Pérez López", informe)
+
+        Ventana(Of FormaDeImpresion)().Dispose()
+        Pulsar(documento.BarraSuperior1.tlbarBtnImpresion)
+        Assert.Equal(informe, Ventana(Of FormaDeImpresion)().CrystalReportViewer1.Text)
     End Sub
 
     <Fact>
