@@ -315,9 +315,9 @@ Partial Public Class documentoSolInfraestructura
     End Sub
 
     ''' <summary>
-    ''' The code comes from resp(0).ediv2naviera before Autoasignar creates the record. Only an
-    ''' exception returns False. An empty nid still returns True, with the document state set to
-    ''' desconocido.
+    ''' The code comes from resp(0).ediv2naviera before Autoasignar creates the record. An
+    ''' exception, an empty nid (the document state is then set to desconocido) or an answer of
+    ''' the service other than RespuestaCorrecta returns False.
     ''' </summary>
     Private Function generacionDeDocumento() As Boolean
         Dim lErrores As Boolean = False
@@ -359,13 +359,15 @@ Partial Public Class documentoSolInfraestructura
                 '/* LLAMADO AL METODO comunicacion respuesta,*/
                 '/*se le pasa el cifrado del EstadoDePaquete, el Validausr, el numero de Documento*/
                 pRetorno = WS_WSEDIV2ControlEJB.SolInfraestructuraDocumento(resp(0), PAR_ClsValidaUsuario, lCifrado.PCifrado)
+                lErrores = Not pRetorno.Equals(PAR_ControlMensajes.RespuestaCorrecta)
 
 
                 lError = 0
             Else
                 gobjEJBDocumento.nidestado_documento = enumEstadoDeDocumento.desconocido
+                lErrores = True
             End If
-            Return True
+            Return Not lErrores
         Catch ex As Exception
             Return False
         End Try

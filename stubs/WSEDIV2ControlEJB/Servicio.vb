@@ -73,13 +73,16 @@ Public Class WSEDIV2ControlEJBService
         Return Documento(Abrir(), nid)
     End Function
 
-    ''' <summary>Stores the request under its document (niddocumento).</summary>
+    ''' <summary>
+    ''' Stores the request under its document (niddocumento) and answers "OK", the session's
+    ''' RespuestaCorrecta. An unknown document is a fault.
+    ''' </summary>
     Public Function SolInfraestructuraDocumento(solicitud As ClsSolInfraRespuesta, valida As ClsValidaUsuario, cifrado As String) As String
         Dim almacen As Almacen = Abrir()
         Documento(almacen, solicitud.niddocumento).documentoSolicitudInfraestructura = solicitud
         Registrar(almacen, solicitud.niddocumento, "Grabado", valida)
         Guardar(almacen)
-        Return solicitud.niddocumento.ToString()
+        Return "OK"
     End Function
 
     ''' <summary>The next number of the consecutive of a naviera.</summary>
