@@ -207,6 +207,7 @@ Partial Public Class documentoSolInfraestructura
                 cr_InformedeLiquidacion.SetDataSource(DS_Auxiliar)
 
                 ofrmLugardeImpresion.CrystalReportViewer1.ReportSource = cr_InformedeLiquidacion
+                ofrmLugardeImpresion.Dispose()
                 ofrmLugardeImpresion = New FormaDeImpresion
                 ofrmLugardeImpresion.CrystalReportViewer1.ReportSource = cr_InformedeLiquidacion
 

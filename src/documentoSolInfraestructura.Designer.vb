@@ -505,6 +505,7 @@ Partial Class documentoSolInfraestructura
         Me.UltraLabel35.Name = "UltraLabel35"
         Me.UltraLabel35.Size = New System.Drawing.Size(50, 18)
         Me.UltraLabel35.TabIndex = 1
+        Me.UltraLabel35.Visible = False
         Me.UltraLabel35.Text = "Nombre"
         '
         'lblBandera
@@ -903,6 +904,7 @@ Partial Class documentoSolInfraestructura
         Me.UltraLabel73.Name = "UltraLabel73"
         Me.UltraLabel73.Size = New System.Drawing.Size(97, 18)
         Me.UltraLabel73.TabIndex = 3
+        Me.UltraLabel73.Visible = False
         Me.UltraLabel73.Text = "Metro/Eslora/Hora"
         '
         'UltraLabel72
