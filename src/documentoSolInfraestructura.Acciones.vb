@@ -177,15 +177,12 @@ Partial Public Class documentoSolInfraestructura
         '/*Variable de Tipo FormayLugardeImpresion para imprimir desde el concesionario*/
         Dim ofrmLugardeImpresion As New FormaDeImpresion
         Dim cr_InformedeLiquidacion As New CrSolInfra
-        Dim pMensaje As String = ""
-        Dim Aprobado As Boolean = False
-        Dim bytPDF() As Byte = Nothing
 
         Cursor = Cursors.WaitCursor
-        ' Printing is allowed only for state code 4, or for company "1" in any state.
+        ' Printing is allowed only for an Aprobado document, or for company "1" in any state.
         Try
             '/*si el documento está aprobado ya, o si es la empresa 1, permito imprimir, sino no*/
-            If gEstadoDocumentoActual = CType(4, enumEstadoDeDocumento) Or PAR_DatosUsuario.nidempresa = "1" Then
+            If gEstadoDocumentoActual = enumEstadoDeDocumento.Aprobado Or PAR_DatosUsuario.nidempresa = "1" Then
                 '---ESTO ES POR QUE EL DS TIENE UNA RESTRICCION DE MAS DE 300 CARACTERES, POR ELLO SE DIJO QUE POR FAVOR LA OTRA PARTE DE LA INFO DE CARGA LA PUSIERAN EN NADA PARA NO ESTAR LLENANDO ESE CAMPO
                 If resp(0).expo = "nada" Then
                     resp(0).expo = ""
@@ -206,9 +203,6 @@ Partial Public Class documentoSolInfraestructura
 
                 cr_InformedeLiquidacion.SetDataSource(DS_Auxiliar)
 
-                ofrmLugardeImpresion.CrystalReportViewer1.ReportSource = cr_InformedeLiquidacion
-                ofrmLugardeImpresion.Dispose()
-                ofrmLugardeImpresion = New FormaDeImpresion
                 ofrmLugardeImpresion.CrystalReportViewer1.ReportSource = cr_InformedeLiquidacion
 
                 '/*esto es para que el PDF que me Genera Carta Porte salga con la Impresora Adobe Demo PDF *
@@ -273,9 +267,7 @@ Partial Public Class documentoSolInfraestructura
     End Sub
 
     Private Sub Nuevo() Handles BarraSuperior1.ApiNuevo_Click
-        Dim lRespuesta As Boolean
         gobjEJBDocumento = New ClsDocumento
-        lRespuesta = True
         '/*Se verifica si se tienen privilegios para crear el documento, de acuerdo al rol del usuario*/
 
         If validaPermisoDeCreacion(26) Then
@@ -300,10 +292,8 @@ Partial Public Class documentoSolInfraestructura
             BarraSuperior1.tlbarBtnDer.Visible = False
             dtpFechaDeCreacion.DateTime = DateTime.Today
             Me.habilitarDeshabilitarCaptura()
-            lRespuesta = True
         Else
             MsgBox("El Documento no debe ser creado por miembros de API")
-            lRespuesta = False
         End If
 
         ' Controls are bound whether or not creation permission was granted.
@@ -322,9 +312,6 @@ Partial Public Class documentoSolInfraestructura
     ''' </summary>
     Private Function generacionDeDocumento() As Boolean
         Dim lErrores As Boolean = False
-        Dim pMensaje As String = ""
-        Dim lError As Integer
-        Dim pCodigo As Integer
         Try
             '/*se obtiene el código de acuerdo a un consecutivo*/
             obtenerCodigoDeDocumento(resp(0).ediv2naviera)
@@ -342,14 +329,10 @@ Partial Public Class documentoSolInfraestructura
                 txtEstado.Text = gobjEJBDocumento.estado_documento
                 txtCodigo.Text = gobjEJBDocumento.nid
                 Dim lCifrado As New WSEDIV2ControlEJB.ClsCifrado
-                Dim lValidaUsr As ClsValidaUsuario
                 Dim pRetorno As String = ""
                 Dim pCifrado As String = ""
                 '***********ESTO DEBE IR EN TODAS LAS OPERACIONES******************
                 '/*Se encriptan los Valores*/
-                lValidaUsr = New WSEDIV2ControlEJB.ClsValidaUsuario
-                lValidaUsr.nidusuario = PAR_ValidaUsuario.nidusuario
-                lValidaUsr.nidempresa = PAR_ValidaUsuario.nidempresa
                 ' Only the document id is encrypted, using the key from PAR_ControlMensajes. The
                 ' service receives it together with resp(0) and the user credentials.
                 pCifrado = gobjEJBDocumento.nid.ToString
@@ -361,9 +344,6 @@ Partial Public Class documentoSolInfraestructura
                 '/*se le pasa el cifrado del EstadoDePaquete, el Validausr, el numero de Documento*/
                 pRetorno = WS_WSEDIV2ControlEJB.SolInfraestructuraDocumento(resp(0), PAR_ClsValidaUsuario, lCifrado.PCifrado)
                 lErrores = Not pRetorno.Equals(PAR_ControlMensajes.RespuestaCorrecta)
-
-
-                lError = 0
             Else
                 gobjEJBDocumento.nidestado_documento = enumEstadoDeDocumento.desconocido
                 lErrores = True

@@ -64,7 +64,6 @@ Partial Public Class documentoSolInfraestructura
     ''' <param name="nid">numero de identificador a obtener</param>
     ''' <remarks></remarks> 
     Public Sub obtenerDocumento(ByVal nid As Integer) Implements MFB.obtenerDocumento
-        Dim objWS As New MdlGeneralesEX.WSEDIV2ControlEJB.ClsValidaUsuario
         Dim pcifrado As New MdlGeneralesEX.WSEDIV2ControlEJB.ClsCifrado
         Try
 
@@ -80,10 +79,7 @@ Partial Public Class documentoSolInfraestructura
             Me.txtEmisor.Text = gobjEJBDocumento.usuario_Solicitante.nombre + " " + gobjEJBDocumento.usuario_Solicitante.apellido_Paterno + " " + gobjEJBDocumento.usuario_Solicitante.apellido_Materno
             Me.txtCodigo.Text = gobjEJBDocumento.codigo_de_documento
             Me.dtpFechaDeCreacion.Value = gobjEJBDocumento.fechacreacion
-            Dim nEstado As mdlGenerales.enumEstadoDeDocumento
-            nEstado = gobjEJBDocumento.estado_documento
             Me.txtEstado.Text = gobjEJBDocumento.descripcion_estado_documento
-            Call DirectCast(nEstado, mdlGenerales.enumEstadoDeDocumento).ToString()
 
         Catch ex As Exception
 
@@ -109,17 +105,12 @@ Partial Public Class documentoSolInfraestructura
     ''' Otherwise the array comes from the query by vid. Only the first element is ever read.
     ''' </summary>
     Private Sub llena_datos(ByVal vid As Integer, ByVal vid2 As Integer)
-        Dim objWs As MdlGeneralesEX.WSEDIV2ControlEJB.SolInfraConsulta = New MdlGeneralesEX.WSEDIV2ControlEJB.SolInfraConsulta
-        Dim objClsValida As New MdlGeneralesEX.WSEDIV2ControlEJB.ClsValidaUsuario
-        Dim pcifrado As New MdlGeneralesEX.WSEDIV2ControlEJB.ClsCifrado
-        objClsValida = PAR_ClsValidaUsuario
         Select Case vid
             Case 0
                 ReDim resp(0)
-                resp(0) = New MdlGeneralesEX.WSEDIV2ControlEJB.ClsSolInfraRespuesta
-                resp(0) = WS_WSEDIV2ControlEJB.SolInfraConsultaEdiV2(vid2, objClsValida, "0")
+                resp(0) = WS_WSEDIV2ControlEJB.SolInfraConsultaEdiV2(vid2, PAR_ClsValidaUsuario, "0")
             Case Else
-                resp = WS_WSEDIV2ControlEJB.SolInfraConsulta(vid, objClsValida, "0")
+                resp = WS_WSEDIV2ControlEJB.SolInfraConsulta(vid, PAR_ClsValidaUsuario, "0")
         End Select
         If Not resp Is Nothing Then
             Me.lblNombre.Text = resp(0).nomnaviera

@@ -75,10 +75,6 @@ Public Class ClsSolInfraRespuesta
     Public productos As ClsProducto()
 End Class
 
-''' <summary>The request message of the operation SolInfraConsulta.</summary>
-Public Class SolInfraConsulta
-End Class
-
 Public Class ClsDocumento
     Public nid As String
     Public nidempresa As String
