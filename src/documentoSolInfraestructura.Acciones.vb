@@ -176,7 +176,7 @@ Partial Public Class documentoSolInfraestructura
     Private Sub imprimirDocumento() Handles BarraSuperior1.ApiImpresion_Click
         '/*Variable de Tipo FormayLugardeImpresion para imprimir desde el concesionario*/
         Dim ofrmLugardeImpresion As New FormaDeImpresion
-        Dim cr_InformedeLiquidacion As New CrSolInfra
+        Dim cr_InformeSolInfra As New CrSolInfra
 
         Cursor = Cursors.WaitCursor
         ' Printing is allowed only for an Aprobado document, or for company "1" in any state.
@@ -201,15 +201,15 @@ Partial Public Class documentoSolInfraestructura
                 ' report.
                 Me.DS_Auxiliar.SOL_INFRAESTRUCTURA.AcceptChanges()
 
-                cr_InformedeLiquidacion.SetDataSource(DS_Auxiliar)
+                cr_InformeSolInfra.SetDataSource(DS_Auxiliar)
 
-                ofrmLugardeImpresion.CrystalReportViewer1.ReportSource = cr_InformedeLiquidacion
+                ofrmLugardeImpresion.CrystalReportViewer1.ReportSource = cr_InformeSolInfra
 
                 '/*esto es para que el PDF que me Genera Carta Porte salga con la Impresora Adobe Demo PDF *
-                cr_InformedeLiquidacion.PrintOptions.PaperSize = PaperSize.PaperLetter
+                cr_InformeSolInfra.PrintOptions.PaperSize = PaperSize.PaperLetter
                 ' Paper size and orientation are set before the viewer is shown, so they apply to
                 ' anything printed from it.
-                cr_InformedeLiquidacion.PrintOptions.PaperOrientation = PaperOrientation.Portrait
+                cr_InformeSolInfra.PrintOptions.PaperOrientation = PaperOrientation.Portrait
                 ' The viewer is opened modeless, so this method returns while the report stays
                 ' open.
                 ofrmLugardeImpresion.Show()

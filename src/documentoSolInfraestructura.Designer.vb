@@ -149,7 +149,7 @@ Partial Class documentoSolInfraestructura
         Me.UltraTabControl1 = New Infragistics.Win.UltraWinTabControl.UltraTabControl()
         Me.UltraTabSharedControlsPage1 = New Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage()
         Me.SOLINFRAESTRUCTURACARGABindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.SOL_INFRAESTRUCTURA_CARGATableAdapter = New BuquesSolInfraestructura.DS_Auxiliar.SOL_INFRAESTRUCTURA_CARGADataTable()
+        Me.SOL_INFRAESTRUCTURA_CARGADataTable = New BuquesSolInfraestructura.DS_Auxiliar.SOL_INFRAESTRUCTURA_CARGADataTable()
         CType(Me.errorProviderForm, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UltraTabPageControl1.SuspendLayout()
         CType(Me.UltraGroupBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -180,7 +180,7 @@ Partial Class documentoSolInfraestructura
         CType(Me.UltraTabControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UltraTabControl1.SuspendLayout()
         CType(Me.SOLINFRAESTRUCTURACARGABindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SOL_INFRAESTRUCTURA_CARGATableAdapter, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SOL_INFRAESTRUCTURA_CARGADataTable, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'BarraSuperior1
@@ -1318,10 +1318,10 @@ Partial Class documentoSolInfraestructura
         Me.SOLINFRAESTRUCTURACARGABindingSource.DataMember = "SOL_INFRAESTRUCTURA_CARGA"
         Me.SOLINFRAESTRUCTURACARGABindingSource.DataSource = Me.DS_Auxiliar
         '
-        'SOL_INFRAESTRUCTURA_CARGATableAdapter
+        'SOL_INFRAESTRUCTURA_CARGADataTable
         '
-        Me.SOL_INFRAESTRUCTURA_CARGATableAdapter.Constraints.AddRange(New System.Data.Constraint() {New System.Data.UniqueConstraint("Constraint1", New String() {"NID"}, True)})
-        Me.SOL_INFRAESTRUCTURA_CARGATableAdapter.TableName = "SOL_INFRAESTRUCTURA_CARGA"
+        Me.SOL_INFRAESTRUCTURA_CARGADataTable.Constraints.AddRange(New System.Data.Constraint() {New System.Data.UniqueConstraint("Constraint1", New String() {"NID"}, True)})
+        Me.SOL_INFRAESTRUCTURA_CARGADataTable.TableName = "SOL_INFRAESTRUCTURA_CARGA"
         '
         'documentoSolInfraestructura
         '
@@ -1371,7 +1371,7 @@ Partial Class documentoSolInfraestructura
         CType(Me.UltraTabControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.UltraTabControl1.ResumeLayout(False)
         CType(Me.SOLINFRAESTRUCTURACARGABindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SOL_INFRAESTRUCTURA_CARGATableAdapter, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SOL_INFRAESTRUCTURA_CARGADataTable, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

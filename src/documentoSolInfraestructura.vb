@@ -47,11 +47,7 @@ Partial Public Class documentoSolInfraestructura
     Friend WithEvents lblmon1 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents DS_Auxiliar As DS_Auxiliar
     Friend WithEvents SOLINFRAESTRUCTURACARGABindingSource As System.Windows.Forms.BindingSource
-    ''' <summary>
-    ''' Despite its name, this field is typed as the SOL_INFRAESTRUCTURA_CARGA data table of
-    ''' DS_Auxiliar, not as a table adapter.
-    ''' </summary>
-    Friend WithEvents SOL_INFRAESTRUCTURA_CARGATableAdapter As DS_Auxiliar.SOL_INFRAESTRUCTURA_CARGADataTable
+    Friend WithEvents SOL_INFRAESTRUCTURA_CARGADataTable As DS_Auxiliar.SOL_INFRAESTRUCTURA_CARGADataTable
     Friend WithEvents UltraDataSource1 As Infragistics.Win.UltraWinDataSource.UltraDataSource
     ''' <summary>
     ''' Unlike the other lbl fields, which are UltraLabel controls, these two are UltraTextEditor
