@@ -27,8 +27,7 @@ Partial Public Class documentoSolInfraestructura
     ''' Any exception in the sequence is caught and only shown as a message.
     ''' </summary>
     Public Sub Init(ByVal penumEstadoDoc As mdlGenerales.enumEstadoDeDocumento, ByVal pTipoDocumento As mdlGenerales.enumTipoDocumento, ByVal ppTipoRolDocumento As mdlGenerales.enumRolesUsuario, Optional ByVal pObjDocumento As Integer = 0, Optional ByVal pParent As Object = Nothing, Optional ByVal penumAccionInicialDeDocumento As enumAccionesDeDocumento = enumAccionesDeDocumento.sinAccion)
-        ' The parameter has the same name as the field, so this sets pTipoRolDocumento. The button
-        ' methods read that value to decide which actions are enabled.
+        ' The button methods read pTipoRolDocumento to decide which actions are enabled.
         pTipoRolDocumento = ppTipoRolDocumento
         PAR_ControlMensajes = New clControlMensajes
         ' This replaces the new instance with the refreshed one. Its CifradoDocumento is used

@@ -56,49 +56,23 @@ Partial Public Class documentoSolInfraestructura
     Friend WithEvents lblcargaexpo As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents lblcargaimpo As Infragistics.Win.UltraWinEditors.UltraTextEditor
 
-    ''' <summary>
-    ''' objParent starts as a plain new Object rather than Nothing, so reading it before it is
-    ''' assigned does not throw a null reference.
-    ''' </summary>
     Dim objParent As Object = New Object()
-    ''' <summary>
-    ''' Until it is assigned, this field holds the zero value of enumRolesUsuario.
-    ''' </summary>
     Dim ppTipoRolDocumento As mdlGenerales.enumRolesUsuario
-    ''' <summary>
-    ''' Both fields start at 0 and keep that value until they are assigned.
-    ''' </summary>
     Dim pViaje As Integer = 0
     Dim pViaje2 As Integer = 0
-    ''' <summary>
-    ''' In Visual Basic, resp(1) sets the upper bound to 1, so the array has two slots, indexes 0
-    ''' and 1, and both hold Nothing until they are assigned.
-    ''' </summary>
     Dim resp(1) As MdlGeneralesEX.WSEDIV2ControlEJB.ClsSolInfraRespuesta
 
-    ''' <summary>
-    ''' InitializeComponent must run first in the constructor. Every control field is Nothing until
-    ''' it runs, so anything that touches a control has to come after this call.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
 
-    ''' <summary>
-    ''' DebuggerNonUserCode makes the debugger step over this method when Just My Code is enabled.
-    ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
-            ' components stays Nothing when the designer adds no container-owned component, and
-            ' this check guards against that. When disposing is False, the call comes from the
-            ' finalizer, so managed objects are left alone.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
         Finally
-            ' The Finally block makes sure the base form still releases its window handle and
-            ' child controls even if disposing the components container throws.
             MyBase.Dispose(disposing)
         End Try
     End Sub
